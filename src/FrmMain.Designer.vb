@@ -26,6 +26,7 @@ Partial Class FrmMain
         Me.ChkCmSearch = New System.Windows.Forms.CheckBox()
         Me.ChkStandard = New System.Windows.Forms.CheckBox()
         Me.ChkDisableRotation = New System.Windows.Forms.CheckBox()
+        Me.BtnTest = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'ChkBeepSound
@@ -68,11 +69,21 @@ Partial Class FrmMain
         Me.ChkDisableRotation.Text = "回転操作無効"
         Me.ChkDisableRotation.UseVisualStyleBackColor = True
         '
+        'BtnTest
+        '
+        Me.BtnTest.Location = New System.Drawing.Point(135, 86)
+        Me.BtnTest.Name = "BtnTest"
+        Me.BtnTest.Size = New System.Drawing.Size(75, 28)
+        Me.BtnTest.TabIndex = 4
+        Me.BtnTest.Text = "試験"
+        Me.BtnTest.UseVisualStyleBackColor = True
+        '
         'FrmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 18.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(222, 124)
+        Me.Controls.Add(Me.BtnTest)
         Me.Controls.Add(Me.ChkDisableRotation)
         Me.Controls.Add(Me.ChkStandard)
         Me.Controls.Add(Me.ChkCmSearch)
@@ -92,4 +103,5 @@ Partial Class FrmMain
     Friend WithEvents ChkCmSearch As CheckBox
     Friend WithEvents ChkStandard As CheckBox
     Friend WithEvents ChkDisableRotation As CheckBox
+    Friend WithEvents BtnTest As Button
 End Class

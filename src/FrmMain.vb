@@ -8,4 +8,10 @@ Public Class FrmMain
         データセーブ()
     End Sub
 
+    Private Sub BtnTest_Click(sender As Object, e As EventArgs) Handles BtnTest.Click
+        Me.Visible = False
+        FrmTest.TopMost = True
+        FrmTest.Show()
+    End Sub
+
 End Class

@@ -1,5 +1,5 @@
-' The settings kept in the Shift_JIS data file, through FrmMain's default instance as ファイル uses it.
-Public Class データファイルTests
+' FrmMain's jobs and the Shift_JIS data file, through FrmMain's default instance as ファイル uses it.
+Public Class 主画面Tests
     Implements IDisposable
 
     Private ReadOnly 一時ディレクトリ As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName())
@@ -44,6 +44,22 @@ Public Class データファイルTests
         Assert.Equal({"ビープ音,0", "サイズ確認,0", "標準サイズ,1", "回転操作無効,1", "再開位置＿横,120", "再開位置＿縦,340", "ボタン高さ,44"}, 行.Take(7))
         Assert.Contains("再開位置＿横４,77", 行)
         Assert.Equal("ボタン高さ５,9", 行.Last())
+    End Sub
+
+    <Fact>
+    Public Sub 試験ボタンは主画面を隠して試験画面を開き閉じると主画面を戻す()
+        書く("ボタン高さ,52")
+        主画面.Show()
+        Dim 試験画面 As FrmTest = Global.ぐるぐるスキッパー.My.MyProject.Forms.FrmTest
+
+        主画面.BtnTest.PerformClick()
+        Assert.False(主画面.Visible)
+        Assert.True(試験画面.Visible)
+        Assert.True(試験画面.TopMost)
+        Assert.Equal("52", 試験画面.LblTargetSize.Text)
+        試験画面.Close()
+        Assert.True(主画面.Visible)
+        主画面.Close()
     End Sub
 
     <Fact>
