@@ -13,7 +13,7 @@ Public Class 主画面Tests
         If System.IO.Directory.Exists(一時ディレクトリ) Then System.IO.Directory.Delete(一時ディレクトリ, True)
     End Sub
 
-    Friend Shared ReadOnly Property 主画面 As FrmMain
+    Private Shared ReadOnly Property 主画面 As FrmMain
         Get
             Return Global.ぐるぐるスキッパー.My.MyProject.Forms.FrmMain
         End Get
