@@ -33,7 +33,7 @@ uintptr_t WindowFromPoint(POINT point)
     if (!d)
         return 0;
     Window root = DefaultRootWindow(d), window = root, child;
-    int x = point.x, y = point.y;
+    int x, y;
     while (XTranslateCoordinates(d, root, window, point.x, point.y, &x, &y, &child) && child != None)
         window = child;
     return window == root ? 0 : (uintptr_t)window;
