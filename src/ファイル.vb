@@ -82,7 +82,7 @@ Public Module ファイル
                         ' Only the first two fields are read. Lines with unknown keys are ignored
                         ' and line order does not matter. If a key appears twice, the later line
                         ' wins.
-                        Dim cols() As String = data_line.Split(CChar(","))
+                        Dim cols() As String = data_line.Split(","c)
                         If cols(0) = "ビープ音" Then
                             ' Any value other than "1" clears the checkbox.
                             If cols(1) = "1" Then
