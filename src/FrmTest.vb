@@ -1,6 +1,6 @@
 Public Class FrmTest
 
-    Private Sub frmTest_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FrmTest_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.TopMost = False
         Me.Visible = False
 
